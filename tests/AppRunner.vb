@@ -1,31 +1,57 @@
 Imports Microsoft.VisualBasic.ApplicationServices
 
 ''' <summary>
-''' Starts a program's own application object the way its Sub Main does, waits until ready says
-''' the program is up, runs check on the UI thread, then closes the open forms so Run returns.
+''' Runs a program's own application object the way its Sub Main does, and drives its forms from
+''' timers on the UI thread, so that steps also run inside the modal dialogs the program opens.
 ''' </summary>
 Friend Module AppRunner
-    Friend Sub RunApp(app As WindowsFormsApplicationBase, args As String(), ready As Func(Of Boolean), check As Action)
-        Dim failure As Exception = Nothing
+    Private failure As Exception
+
+    ''' <summary>Runs action once ready holds, inside whatever message loop runs then.</summary>
+    Friend Sub Later(ready As Func(Of Boolean), action As Action)
         Dim poll As New Timer With {.Interval = 100}
         AddHandler poll.Tick,
             Sub()
                 If Not ready() Then Return
-                poll.Stop()
+                poll.Dispose()
                 Try
-                    check()
+                    action()
                 Catch ex As Exception
-                    failure = ex
+                    If failure Is Nothing Then failure = ex
                 End Try
-                For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-                    f.Close()
-                Next
             End Sub
         poll.Start()
+    End Sub
+
+    ''' <summary>Starts the program, runs check once ready holds, then closes its forms.</summary>
+    Friend Sub RunApp(app As WindowsFormsApplicationBase, args As String(), ready As Func(Of Boolean), check As Action)
+        failure = Nothing
+        Dim started = Now
+        Later(Function() ready() OrElse Now > started.AddSeconds(60),
+              Sub()
+                  Try
+                      If Not ready() Then Throw New TimeoutException("the program did not get ready")
+                      check()
+                  Finally
+                      For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+                          f.Close()
+                      Next
+                  End Try
+              End Sub)
         app.Run(args)
-        poll.Dispose()
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
+
+    ''' <summary>Presses a button of the next message box, when it shows.</summary>
+    Friend Sub Answer(button As String)
+        Later(Function() MessageBoxButton(button) IsNot Nothing, Sub() MessageBoxButton(button).PerformClick())
+    End Sub
+
+    Private Function MessageBoxButton(text As String) As Button
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name.Contains("MessageBox")) _
+            .SelectMany(Function(f) f.Controls.OfType(Of Button)) _
+            .FirstOrDefault(Function(b) b.Text.Replace("&", "") = text)
+    End Function
 
     ''' <summary>Raises a control's protected mouse event, as a press or release on it does.</summary>
     Friend Sub Mouse(target As Control, what As String, x As Integer, y As Integer)

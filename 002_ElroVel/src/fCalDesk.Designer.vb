@@ -178,7 +178,7 @@ Partial Class fCalDesk
         Me.Opacity = 0.25R
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TransparencyKey = System.Drawing.Color.Transparent
         Me.RightClickMenu.ResumeLayout(False)
         Me.ResumeLayout(False)

@@ -105,7 +105,7 @@ Partial Class fMain
         Me.lTime.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.lTime.Location = New System.Drawing.Point(12, 2)
         Me.lTime.Name = "lTime"
-        Me.lTime.Size = New System.Drawing.Size(129, 17)
+        Me.lTime.Size = New System.Drawing.Size(129, 20)
         Me.lTime.TabIndex = 0
         Me.lTime.Tag = ""
         Me.lTime.Text = "Timia"
@@ -707,7 +707,7 @@ Partial Class fMain
         Me.Name = "fMain"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
         Me.TransparencyKey = System.Drawing.Color.Violet
         Me.pOptions.ResumeLayout(False)

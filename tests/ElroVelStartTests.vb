@@ -1,0 +1,54 @@
+Imports ElroVel
+
+Public Class ElroVelStartTests
+    <Fact>
+    Public Sub FirstStartMakesTheDataFolderShowsTheClockAndTheStartWindowsAndHelpStarts()
+        DefaultSettings()
+        RunElroVel(Sub(f)
+                       Dim folder = ElroVel.My.Settings.Path
+                       Assert.Equal(ElroVel.My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/Timia", folder)
+                       Assert.True(Directory.Exists(Path.Combine(folder, "Alarms")))
+                       Assert.True(Directory.Exists(Path.Combine(folder, "Tasks")))
+                       Assert.False(ElroVel.My.Settings.First)
+                       Assert.InRange((TimeOfDay - CDate(f.lTime.Text)).TotalSeconds, 0, 2)
+                       Assert.True(f.PanelBack.Visible)
+
+                       Dim getStart = ElroVel.My.Forms.fGetStart, whatsNew = ElroVel.My.Forms.fWhtsNew
+                       Assert.True(getStart.Visible)
+                       Assert.True(whatsNew.Visible)
+                       Assert.Equal(getStart.Right + 20, whatsNew.Left)
+
+                       f.lTime_Click(f.lTime, EventArgs.Empty)
+                       f.bHelp.PerformClick()
+                       Dim help = HelpProcess()
+                       Assert.NotNull(help)
+                       Assert.Contains("/Main", help.Item2)
+                       help.Item1.Kill()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartWindowsStayShutWhenTheirSettingsAreOff()
+        NewDataFolder()
+        RunElroVel(Sub(f)
+                       Assert.False(ElroVel.My.Forms.fGetStart.Visible)
+                       Assert.False(ElroVel.My.Forms.fWhtsNew.Visible)
+                   End Sub)
+    End Sub
+
+    ''' <summary>The Help.exe process that Shell started, with its command line, waiting up to 5 s.</summary>
+    Private Function HelpProcess() As Tuple(Of Process, String)
+        For i = 1 To 50
+            For Each p In Process.GetProcesses()
+                Dim line As String = Nothing
+                Try
+                    line = File.ReadAllText("/proc/" & p.Id & "/cmdline").Replace(ChrW(0), " ")
+                Catch ex As IOException
+                End Try
+                If line IsNot Nothing AndAlso line.Contains("Help.exe") Then Return Tuple.Create(p, line)
+            Next
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+End Class
