@@ -18,6 +18,7 @@ Friend Module AppRunner
                     action()
                 Catch ex As Exception
                     If failure Is Nothing Then failure = ex
+                    CloseAll()
                 End Try
             End Sub
         poll.Start()
@@ -33,14 +34,51 @@ Friend Module AppRunner
                       If Not ready() Then Throw New TimeoutException("the program did not get ready")
                       check()
                   Finally
-                      For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-                          f.Close()
-                      Next
+                      CloseAll()
                   End Try
               End Sub)
         app.Run(args)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
+
+    ''' <summary>The shown form of type T, or Nothing.</summary>
+    Friend Function Shown(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>Runs action on the form of type T once it shows, then closes it if still open.</summary>
+    Friend Sub WhenShown(Of T As Form)(action As Action(Of T))
+        Later(Function() Shown(Of T)() IsNot Nothing,
+              Sub()
+                  Dim form = Shown(Of T)()
+                  Try
+                      action(form)
+                  Finally
+                      If Not form.IsDisposed AndAlso form.Visible Then form.Close()
+                  End Try
+              End Sub)
+    End Sub
+
+    ''' <summary>Waits, letting the program's timers run, until done holds or seconds pass.</summary>
+    Friend Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
+        Dim until = Now.AddSeconds(seconds)
+        Do Until done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return done()
+    End Function
+
+    Private Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>The shown dialog of Windows Forms itself (a file, colour or font dialog), or Nothing.</summary>
+    Friend Function LibraryDialog() As Form
+        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Assembly Is GetType(Form).Assembly)
+    End Function
 
     ''' <summary>Presses a button of the next message box, when it shows.</summary>
     Friend Sub Answer(button As String)
@@ -61,9 +99,6 @@ Friend Module AppRunner
 
     ''' <summary>Lets the window manager answer what the form asked of it.</summary>
     Friend Sub Settle()
-        For i = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Next
+        WaitFor(Function() False, 1)
     End Sub
 End Module

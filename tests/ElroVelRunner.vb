@@ -29,3 +29,13 @@ Friend Module ElroVelRunner
                Sub() check(ElroVel.My.Forms.fMain))
     End Sub
 End Module
+
+''' <summary>Alarm files as fAlarm.bSave_Click writes them, for tests that need alarms.</summary>
+Friend Module AlarmFiles
+    Friend Function WriteAlarm(folder As String, name As String, enabled As Boolean, time As Date, everyDay As Boolean, sound As Integer, Optional description As String = "") As String
+        Dim file = Path.Combine(folder, "Alarms", name & ".sta")
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        IO.File.WriteAllLines(file, {If(enabled, "1", "0"), CStr(time.Hour), CStr(time.Minute), CStr(time.Second), If(everyDay, "1", "0"), CStr(sound), "/no/such/sound.wav", name, description})
+        Return file
+    End Function
+End Module
