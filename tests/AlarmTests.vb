@@ -110,6 +110,8 @@ Public Class AlarmTests
                        Assert.Equal("1 alarm is running", status())
                        WriteAlarm(folder, "b", True, New Date(1, 1, 1, 7, 0, 0), True, 0)
                        Assert.Equal("2 alarms are running", status())
+                       f.pOptions.Visible = False
+                       f.lTime_Click(f.lTime, EventArgs.Empty)
                        f.bAlOff.PerformClick()
                        Assert.Equal({"0", "6", "0", "0"}, IO.File.ReadAllLines(first).Take(4))
                        Assert.Empty(f.pAlarms.Controls)

@@ -37,7 +37,14 @@ Friend Module AppRunner
                       CloseAll()
                   End Try
               End Sub)
+        Dim unhandled As Threading.ThreadExceptionEventHandler =
+            Sub(sender, e)
+                If failure Is Nothing Then failure = e.Exception
+                CloseAll()
+            End Sub
+        AddHandler Application.ThreadException, unhandled
         app.Run(args)
+        RemoveHandler Application.ThreadException, unhandled
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -93,8 +100,16 @@ Friend Module AppRunner
 
     ''' <summary>Raises a control's protected mouse event, as a press or release on it does.</summary>
     Friend Sub Mouse(target As Control, what As String, x As Integer, y As Integer)
-        Dim args As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
-        GetType(Control).GetMethod("On" & what, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {args})
+        Raise(target, "On" & what, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+    End Sub
+
+    ''' <summary>Calls a component's non-public On... method, as the event it stands for does.</summary>
+    Friend Sub Raise(target As Object, method As String, args As EventArgs)
+        Dim type = target.GetType()
+        Do Until type.GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly) IsNot Nothing
+            type = type.BaseType
+        Loop
+        type.GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly).Invoke(target, New Object() {args})
     End Sub
 
     ''' <summary>Lets the window manager answer what the form asked of it.</summary>
