@@ -77,8 +77,9 @@ Public Class AlarmTests
     <Fact>
     Public Sub AnAlarmRingsAtItsSecondAndAOnceAlarmIsSwitchedOff()
         Dim folder = NewDataFolder()
-        Dim file = WriteAlarm(folder, "Tea", True, Now.AddSeconds(5), False, 5, "Brew it")
         RunElroVel(Sub(f)
+                       Dim file = WriteAlarm(folder, "Tea", True, Now.AddSeconds(3), False, 5, "Brew it")
+                       f.bGetAlarms_Click(f, EventArgs.Empty)
                        Dim rang = False
                        WhenShown(Of fAlarmRing)(Sub(ring)
                                                     Assert.Equal("Tea", ring.lAlarmName.Text)

@@ -22,10 +22,10 @@ Friend Module ElroVelRunner
         Return folder
     End Function
 
-    ''' <summary>Runs ElroVel.exe's start, then check once the clock bar is up after the splash.</summary>
+    ''' <summary>Runs ElroVel.exe's start, then check once fMain_Load has shown or hidden the clock.</summary>
     Friend Sub RunElroVel(check As Action(Of fMain))
         RunApp(ElroVel.My.Application, {},
-               Function() ElroVel.My.Forms.fMain.Visible AndAlso Not Application.OpenForms.OfType(Of Splash).Any(),
+               Function() Shown(Of fMain)() IsNot Nothing AndAlso (ElroVel.My.Forms.fMain.PanelBack.Visible OrElse ElroVel.My.Forms.fMain.tClockHider.Enabled),
                Sub() check(ElroVel.My.Forms.fMain))
     End Sub
 End Module
@@ -37,5 +37,19 @@ Friend Module AlarmFiles
         Directory.CreateDirectory(Path.GetDirectoryName(file))
         IO.File.WriteAllLines(file, {If(enabled, "1", "0"), CStr(time.Hour), CStr(time.Minute), CStr(time.Second), If(everyDay, "1", "0"), CStr(sound), "/no/such/sound.wav", name, description})
         Return file
+    End Function
+End Module
+
+''' <summary>Task files as fScheduleTasks.bOK_Click writes them: title, day, month, year, description.</summary>
+Friend Module TaskFiles
+    Friend Function WriteTask(folder As String, day As Date, title As String, Optional description As String = "") As String
+        Dim file = Path.Combine(folder, "Tasks", day.ToString("yyyyMMdd") & ".sts")
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        IO.File.WriteAllLines(file, {title, day.ToString("dd"), day.ToString("MM"), day.ToString("yyyy"), description})
+        Return file
+    End Function
+
+    Friend Function TaskFileNames(folder As String) As String()
+        Return Directory.GetFiles(Path.Combine(folder, "Tasks")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n, StringComparer.Ordinal).ToArray()
     End Function
 End Module

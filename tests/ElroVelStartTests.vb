@@ -7,15 +7,15 @@ Public Class ElroVelStartTests
         RunElroVel(Sub(f)
                        Dim folder = ElroVel.My.Settings.Path
                        Assert.Equal(ElroVel.My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/Timia", folder)
-                       Assert.True(Directory.Exists(Path.Combine(folder, "Alarms")))
-                       Assert.True(Directory.Exists(Path.Combine(folder, "Tasks")))
+                       Assert.True(Directory.Exists(Path.Combine(folder, "Alarms")), "alarms")
+                       Assert.True(Directory.Exists(Path.Combine(folder, "Tasks")), "tasks")
                        Assert.False(ElroVel.My.Settings.First)
                        Assert.InRange((TimeOfDay - CDate(f.lTime.Text)).TotalSeconds, 0, 2)
-                       Assert.True(f.PanelBack.Visible)
+                       Assert.True(f.PanelBack.Visible, "clock")
 
                        Dim getStart = ElroVel.My.Forms.fGetStart, whatsNew = ElroVel.My.Forms.fWhtsNew
-                       Assert.True(getStart.Visible)
-                       Assert.True(whatsNew.Visible)
+                       Assert.True(getStart.Visible, "getting started")
+                       Assert.True(whatsNew.Visible, "what is new")
                        Assert.Equal(getStart.Right + 20, whatsNew.Left)
 
                        f.lTime_Click(f.lTime, EventArgs.Empty)
