@@ -1,6 +1,6 @@
 ' Stand-in for My.Application.Info (Visual Basic's AssemblyInfo): Mono's WorkingSet returns 0.
-' WorkingSet reads the process's working set; the other members the program calls hand on to the
-' real AssemblyInfo.
+' WorkingSet reads the process's working set; the other members the program calls hand on to a
+' real AssemblyInfo of this program's assembly.
 Imports Microsoft.VisualBasic.ApplicationServices
 
 Namespace My
@@ -9,7 +9,7 @@ Namespace My
 
         Friend Shadows ReadOnly Property Info() As AssemblyInfoStandIn
             Get
-                If infoStandIn Is Nothing Then infoStandIn = New AssemblyInfoStandIn(MyBase.Info)
+                If infoStandIn Is Nothing Then infoStandIn = New AssemblyInfoStandIn(New AssemblyInfo(GetType(MyApplication).Assembly))
                 Return infoStandIn
             End Get
         End Property

@@ -18,7 +18,9 @@ Friend Module AppRunner
                     action()
                 Catch ex As Exception
                     If failure Is Nothing Then failure = ex
-                    CloseAll()
+                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).Reverse().ToList()
+                        f.Close()
+                    Next
                 End Try
             End Sub
         poll.Start()
@@ -40,7 +42,6 @@ Friend Module AppRunner
         Dim unhandled As Threading.ThreadExceptionEventHandler =
             Sub(sender, e)
                 If failure Is Nothing Then failure = e.Exception
-                CloseAll()
             End Sub
         AddHandler Application.ThreadException, unhandled
         app.Run(args)

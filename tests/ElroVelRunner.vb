@@ -28,6 +28,22 @@ Friend Module ElroVelRunner
                Function() Shown(Of fMain)() IsNot Nothing AndAlso (ElroVel.My.Forms.fMain.PanelBack.Visible OrElse ElroVel.My.Forms.fMain.tClockHider.Enabled),
                Sub() check(ElroVel.My.Forms.fMain))
     End Sub
+
+    ''' <summary>The Help.exe process that Shell started, with its command line, waiting up to 5 s.</summary>
+    Friend Function HelpProcess() As Tuple(Of Process, String)
+        For i = 1 To 50
+            For Each p In Process.GetProcesses()
+                Dim line As String = Nothing
+                Try
+                    line = File.ReadAllText("/proc/" & p.Id & "/cmdline").Replace(ChrW(0), " ")
+                Catch ex As IOException
+                End Try
+                If line IsNot Nothing AndAlso line.Contains("Help.exe") Then Return Tuple.Create(p, line)
+            Next
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
 End Module
 
 ''' <summary>Alarm files as fAlarm.bSave_Click writes them, for tests that need alarms.</summary>

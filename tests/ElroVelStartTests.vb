@@ -36,19 +36,4 @@ Public Class ElroVelStartTests
                    End Sub)
     End Sub
 
-    ''' <summary>The Help.exe process that Shell started, with its command line, waiting up to 5 s.</summary>
-    Private Function HelpProcess() As Tuple(Of Process, String)
-        For i = 1 To 50
-            For Each p In Process.GetProcesses()
-                Dim line As String = Nothing
-                Try
-                    line = File.ReadAllText("/proc/" & p.Id & "/cmdline").Replace(ChrW(0), " ")
-                Catch ex As IOException
-                End Try
-                If line IsNot Nothing AndAlso line.Contains("Help.exe") Then Return Tuple.Create(p, line)
-            Next
-            Threading.Thread.Sleep(100)
-        Next
-        Return Nothing
-    End Function
 End Class

@@ -235,7 +235,7 @@ Public Class fSettings
         fCalDesk.BackColor = SCalendar.Default.BackColour
         fCalDesk.Calendar.ForeColor = SCalendar.Default.ForeColour
         fCalDesk.Calendar.Font = SCalendar.Default.Font
-        fCalDesk.Calendar.FirstDayOfWeek = SCalendar.Default.FirstDay
+        fCalDesk.Calendar.FirstDayOfWeek = If(SCalendar.Default.FirstDay = 0, Day.Default, SCalendar.Default.FirstDay - 1)
 
         bclose_Click(sender, e)
     End Sub
