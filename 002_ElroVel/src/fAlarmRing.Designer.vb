@@ -236,7 +236,7 @@ Partial Class fAlarmRing
         Me.Controls.Add(Me.sys)
         Me.Controls.Add(Me.bclose)
         Me.Controls.Add(Me.Label1)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "fAlarmRing"

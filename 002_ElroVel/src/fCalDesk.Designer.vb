@@ -173,7 +173,7 @@ Partial Class fCalDesk
         Me.Controls.Add(Me.Y)
         Me.Controls.Add(Me.sys)
         Me.Controls.Add(Me.Calendar)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "fCalDesk"
         Me.Opacity = 0.25R
         Me.ShowIcon = False

@@ -213,7 +213,7 @@ Partial Class fScheduleAdd
         Me.Controls.Add(Me.lblLname)
         Me.Controls.Add(Me.tName)
         Me.Controls.Add(Me.lTitle)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "fScheduleAdd"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False

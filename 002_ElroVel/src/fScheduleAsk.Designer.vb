@@ -164,7 +164,7 @@ Partial Class fScheduleAsk
         Me.Controls.Add(Me.bDelete)
         Me.Controls.Add(Me.bHelp)
         Me.Controls.Add(Me.BLeaveT)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "fScheduleAsk"

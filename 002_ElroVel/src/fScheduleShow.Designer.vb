@@ -115,7 +115,7 @@ Partial Class fScheduleShow
         Me.Controls.Add(Me.sys)
         Me.Controls.Add(Me.tFileName)
         Me.Controls.Add(Me.lMessage)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = New System.Drawing.Point(1050, 0)
         Me.Name = "fScheduleShow"

@@ -1569,7 +1569,7 @@ Partial Class fSettings
         Me.Controls.Add(Me.bSave)
         Me.Controls.Add(Me.bclose)
         Me.Controls.Add(Me.Label1)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Name = "fSettings"
