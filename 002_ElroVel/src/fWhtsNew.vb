@@ -1,17 +1,15 @@
+''' <summary>The getting-started window with the parts the program has as its text.</summary>
 Public Class fWhtsNew
+    Inherits fGetStart
 
-    Private Sub fWhtsNew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' fMain writes the left edge into Twht when both start windows show, so they stand side
-        ' by side; otherwise the window is centred.
-        Me.Top = My.Computer.Screen.WorkingArea.Height / 2 - Me.Height / 2
-        If fMain.Twht.Text <> Nothing Then
-            Me.Left = fMain.Twht.Text
-        Else
-            Me.Left = My.Computer.Screen.WorkingArea.Width / 2 - Me.Width / 2
-        End If
+    Public Sub New()
+        lTitle.Text = "What is new"
+        lText.Text = "ElroVel has:" & vbCrLf & vbCrLf & "- a clock bar that you can move, colour and hide" & vbCrLf & _
+            "- alarms that ring once or every day" & vbCrLf & "- a countdown timer" & vbCrLf & _
+            "- schedule tasks with reminders" & vbCrLf & "- a desktop calendar" & vbCrLf & "- settings for every part"
     End Sub
 
-    Private Sub bOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOK.Click
-        Me.Close()
-    End Sub
+    Protected Overrides Function LeftBox() As TextBox
+        Return fMain.Twht
+    End Function
 End Class
