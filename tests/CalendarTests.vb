@@ -19,6 +19,7 @@ Public Class CalendarTests
                        Assert.Equal(0.3, c.Opacity, 2)
                        Cursor.Position = New Drawing.Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2)
                        Assert.True(WaitFor(Function() c.Opacity = 1, 3))
+                       Cursor.Position = New Drawing.Point(c.Right + 50, c.Bottom + 50)
 
                        Mouse(c.Calendar, "MouseDown", 30, 40)
                        Mouse(c.Calendar, "MouseUp", 80, 25)

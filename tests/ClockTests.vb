@@ -36,7 +36,7 @@ Public Class ClockTests
                    End Sub)
         SClock.Default.Reload()
         Assert.Equal({moved.X, moved.Y}, {SClock.Default.Left, SClock.Default.Top})
-        RunElroVel(Sub(f) Assert.Equal(moved, f.Location))
+        RunElroVel(Sub(f) Assert.True(WaitFor(Function() f.Location = moved, 3), f.Location.ToString()))
     End Sub
 
     <Fact>

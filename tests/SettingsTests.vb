@@ -3,6 +3,8 @@ Imports ElroVel
 Public Class SettingsTests
     ''' <summary>Opens fSettings from the options panel and runs change on it while it shows.</summary>
     Private Shared Sub InSettings(f As fMain, change As Action(Of fSettings))
+        ' The pointer stays off the calendar, which turns opaque under it.
+        Cursor.Position = New Drawing.Point(0, Screen.PrimaryScreen.Bounds.Height - 1)
         Later(Function() Shown(Of fSettings)() IsNot Nothing, Sub() change(Shown(Of fSettings)()))
         f.lTime_Click(f.lTime, EventArgs.Empty)
         f.bSet.PerformClick()
@@ -76,6 +78,8 @@ Public Class SettingsTests
                        Dim calendar = ElroVel.My.Forms.fCalDesk
                        Assert.True(calendar.Visible)
                        Assert.Equal(Day.Monday, calendar.Calendar.FirstDayOfWeek)
+                       Cursor.Position = New Drawing.Point(calendar.Right + 50, calendar.Bottom + 50)
+                       Assert.True(WaitFor(Function() calendar.Opacity < 1, 3))
                        Assert.Equal(0.5, calendar.Opacity, 2)
                        Assert.False(ElroVel.My.Settings.WhatsNew)
                        WhenShown(Of fAlarm)(Sub(a)
