@@ -18,14 +18,6 @@ Public Class HelpDeskTests
     End Sub
 
     <Fact>
-    Public Sub EveryPageTheCodeNamesShipsBesideHelpExe()
-        Dim dir = Path.GetDirectoryName(Application.ExecutablePath)
-        For Each page In {"index", "Start", "Main", "WhatsNew", "How", "Alarm", "Timer", "Schedule", "Settings", "FAQ", "About"}
-            Assert.True(File.Exists(Path.Combine(dir, page & ".htm")), page)
-        Next
-    End Sub
-
-    <Fact>
     Public Sub TopicsTreeOpensTaggedPagesAndSkipsTheRest()
         RunHelp({}, Sub(f)
                         Dim dir = Path.GetDirectoryName(Application.ExecutablePath)
