@@ -21,11 +21,12 @@ Public Class CalendarTests
                        Assert.True(WaitFor(Function() c.Opacity = 1, 3))
                        Cursor.Position = New Drawing.Point(c.Right + 50, c.Bottom + 50)
 
+                       Dim start = c.Location
                        Mouse(c.Calendar, "MouseDown", 30, 40)
                        Mouse(c.Calendar, "MouseUp", 80, 25)
-                       Assert.Equal(New Drawing.Point(550, 15), c.Location)
+                       Assert.Equal(New Drawing.Point(start.X + 50, start.Y - 15), c.Location)
                        SCalendar.Default.Reload()
-                       Assert.Equal({550, 15}, {SCalendar.Default.Left, SCalendar.Default.Top})
+                       Assert.Equal({c.Left, c.Top}, {SCalendar.Default.Left, SCalendar.Default.Top})
 
                        c.Calendar.SelectionStart = Today.AddDays(40)
                        c.ToolStripMenuItem1.PerformClick()
@@ -55,9 +56,11 @@ Public Class CalendarTests
         SCalendar.Default.Startup = True
         SCalendar.Default.Left = 200
         SCalendar.Default.Save()
+        Dim placed As Integer
+        Later(Function() Shown(Of Splash)() IsNot Nothing, Sub() placed = ElroVel.My.Forms.fCalDesk.Left)
         RunElroVel(Sub(f)
                        Assert.True(ElroVel.My.Forms.fCalDesk.Visible)
-                       Assert.Equal(200, ElroVel.My.Forms.fCalDesk.Left)
+                       Assert.Equal(200, placed)
                    End Sub)
     End Sub
 End Class

@@ -4,6 +4,14 @@ Public Class ElroVelStartTests
     <Fact>
     Public Sub FirstStartMakesTheDataFolderShowsTheClockAndTheStartWindowsAndHelpStarts()
         DefaultSettings()
+        ' Where each start window's Load puts it, before the window manager's reply (see ClockTests).
+        Dim lefts As New List(Of Integer)
+        Later(Function() Shown(Of Splash)() IsNot Nothing,
+              Sub()
+                  For Each w As Form In {ElroVel.My.Forms.fGetStart, ElroVel.My.Forms.fWhtsNew}
+                      AddHandler w.Load, Sub() lefts.Add(w.Left)
+                  Next
+              End Sub)
         RunElroVel(Sub(f)
                        Dim folder = ElroVel.My.Settings.Path
                        Assert.Equal(ElroVel.My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/Timia", folder)
@@ -16,7 +24,7 @@ Public Class ElroVelStartTests
                        Dim getStart = ElroVel.My.Forms.fGetStart, whatsNew = ElroVel.My.Forms.fWhtsNew
                        Assert.True(getStart.Visible, "getting started")
                        Assert.True(whatsNew.Visible, "what is new")
-                       Assert.Equal(getStart.Right + 20, whatsNew.Left)
+                       Assert.Equal({lefts(0), lefts(0) + getStart.Width + 20}, lefts)
 
                        f.lTime_Click(f.lTime, EventArgs.Empty)
                        f.bHelp.PerformClick()

@@ -71,8 +71,10 @@ Public Class SettingsTests
                        Assert.Equal(2, SClock.Default.Theme)
                        Assert.Equal(f.lTime.ForeColor.ToArgb(), SClock.Default.Colour.ToArgb())
                    End Sub)
+        Dim placed As Integer
+        Later(Function() Shown(Of Splash)() IsNot Nothing, Sub() placed = ElroVel.My.Forms.fMain.Left)
         RunElroVel(Sub(f)
-                       Assert.Equal(right - f.Width, f.Left)
+                       Assert.Equal(right - f.Width, placed)
                        Assert.Equal(SClock.Default.Colour.ToArgb(), f.lTime.ForeColor.ToArgb())
                        Assert.NotNull(f.PanelBack.BackgroundImage)
                        Dim calendar = ElroVel.My.Forms.fCalDesk
