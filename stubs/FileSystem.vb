@@ -1,7 +1,8 @@
 ' Stand-in for My.Computer.FileSystem (Visual Basic's FileSystemProxy). Mono's proxy fails
 ' DeleteFile(file, UIOption, RecycleOption): it deletes a directory of that name and throws
 ' DirectoryNotFoundException. That member goes to Microsoft.VisualBasic.FileIO.FileSystem, which
-' works here; every other member the program calls hands on to the real proxy.
+' works here; every other member the program calls hands on to the real proxy. GetFiles returns
+' the names sorted, as Windows lists them: Mono returns the folder's own order.
 Imports Microsoft.VisualBasic.FileIO
 Imports Microsoft.VisualBasic.MyServices
 
@@ -51,7 +52,9 @@ Namespace My
         End Function
 
         Friend Function GetFiles(directory As String, searchType As SearchOption, ParamArray wildcards() As String) As ObjectModel.ReadOnlyCollection(Of String)
-            Return proxy.GetFiles(directory, searchType, wildcards)
+            Dim files As New List(Of String)(proxy.GetFiles(directory, searchType, wildcards))
+            files.Sort(StringComparer.Ordinal)
+            Return files.AsReadOnly()
         End Function
 
         Friend Function GetParentPath(path As String) As String

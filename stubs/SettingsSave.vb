@@ -1,12 +1,16 @@
 ' Stand-in for a fault of Mono's ApplicationSettingsBase.Save: Mono writes every setting that
-' still holds its default value as an empty value, and the next start reads that back as
-' Color.Empty, an empty path or nothing. Each settings class here gives those values their
-' default once more before Save writes them, so what is written is what the program holds.
+' still holds its default value, or that nothing has read yet, as an empty value, and the next
+' start reads that back as Color.Empty, an empty path or nothing. Each settings class here reads
+' every setting and gives the defaults their value once more before Save writes them, so what is
+' written is what the program holds.
 Imports System.ComponentModel
 Imports System.Configuration
 
 Friend Module SettingsSave
     Friend Sub KeepDefaults(settings As ApplicationSettingsBase)
+        For Each setting As SettingsProperty In settings.Properties
+            Dim read As Object = settings(setting.Name)
+        Next
         For Each value As SettingsPropertyValue In settings.PropertyValues
             If value.UsingDefaultValue Then value.PropertyValue = value.PropertyValue
         Next

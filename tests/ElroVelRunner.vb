@@ -3,10 +3,16 @@ Imports ElroVel
 
 ''' <summary>Starts ElroVel through its own application object, on settings and data a test sets.</summary>
 Friend Module ElroVelRunner
-    ''' <summary>Every settings class back at its defaults: what a first start finds.</summary>
+    ''' <summary>What a first start finds: no user.config of this runner, and no setting read yet.</summary>
     Friend Sub DefaultSettings()
+        Dim local = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        If Directory.Exists(local) Then
+            For Each folder In Directory.GetDirectories(local, Path.GetFileName(Reflection.Assembly.GetEntryAssembly().Location) & "_*", SearchOption.AllDirectories)
+                Directory.Delete(folder, True)
+            Next
+        End If
         For Each settings As ApplicationSettingsBase In {ElroVel.My.Settings, SClock.Default, SAlarm.Default, SCalendar.Default, SSchedule.Default, STimer.Default}
-            settings.Reset()
+            settings.Reload()
         Next
     End Sub
 

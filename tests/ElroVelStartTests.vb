@@ -20,6 +20,7 @@ Public Class ElroVelStartTests
                        Assert.False(ElroVel.My.Settings.First)
                        Assert.InRange((TimeOfDay - CDate(f.lTime.Text)).TotalSeconds, 0, 2)
                        Assert.True(f.PanelBack.Visible, "clock")
+                       ClockHasItsDefaultLook(f)
 
                        Dim getStart = ElroVel.My.Forms.fGetStart, whatsNew = ElroVel.My.Forms.fWhtsNew
                        Assert.True(getStart.Visible, "getting started")
@@ -33,6 +34,15 @@ Public Class ElroVelStartTests
                        Assert.Contains("/Main", help.Item2)
                        help.Item1.Kill()
                    End Sub)
+        ' The next start reads back what the first start saved.
+        ElroVel.My.Settings.Reload()
+        SClock.Default.Reload()
+        RunElroVel(AddressOf ClockHasItsDefaultLook)
+    End Sub
+
+    Private Shared Sub ClockHasItsDefaultLook(f As fMain)
+        Assert.Equal(Drawing.Color.FromArgb(255, 255, 128).ToArgb(), f.lTime.ForeColor.ToArgb())
+        Assert.True(f.lTime.Font.Size = 12.75F AndAlso f.lTime.Font.Bold, f.lTime.Font.ToString())
     End Sub
 
     <Fact>

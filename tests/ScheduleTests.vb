@@ -66,6 +66,21 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
+    Public Sub TasksWindowHeadsWithTheNearestTaskWhateverOrderTheFolderListsItsFiles()
+        Dim folder = NewDataFolder()
+        For Each days In {1, 3, 6}
+            WriteTask(folder, Today.AddDays(days), "In " & days)
+        Next
+        RunElroVel(Sub(f)
+                       WhenShown(Of fScheduleTasks)(Sub(t)
+                                                        Assert.Equal({"In 1", "On " & Today.AddDays(1).ToString("dd-MM-yyyy")}, {t.lTitle.Text, t.ldate.Text})
+                                                        Assert.Equal({"In 1"}, t.ListB.Items.Cast(Of ListViewItem).Where(Function(i) i.Font.Bold).Select(Function(i) i.Text))
+                                                    End Sub)
+                       f.ToolStripMenuItem2.PerformClick()
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TasksWithinTheDaysSettingOpenDriftingRemindersAndOldTasksGoWhenSet()
         Dim folder = NewDataFolder()
         SSchedule.Default.Days = 3

@@ -137,7 +137,7 @@ Public Class fScheduleTasks
                 ListB.Items(0).Font = New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular)
                 ListB.Items(0).ForeColor = Color.DarkGreen
                 ' The first file read with a date of today or later gets bold and fills the header
-                ' labels. Which file that is depends on the order GetFiles returns.
+                ' labels. GetFiles returns the yyyyMMdd file names sorted, so that is the nearest task.
                 If nextOne = False Then
                     Try
                         ListB.Items(0).Font = New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Bold)
