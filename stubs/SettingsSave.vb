@@ -9,10 +9,9 @@ Imports System.Configuration
 Friend Module SettingsSave
     Friend Sub KeepDefaults(settings As ApplicationSettingsBase)
         For Each setting As SettingsProperty In settings.Properties
-            Dim read As Object = settings(setting.Name)
-        Next
-        For Each value As SettingsPropertyValue In settings.PropertyValues
-            If value.UsingDefaultValue Then value.PropertyValue = value.PropertyValue
+            Dim current As Object = settings(setting.Name)
+            Dim value As SettingsPropertyValue = settings.PropertyValues(setting.Name)
+            If value.UsingDefaultValue Then value.PropertyValue = current
         Next
     End Sub
 End Module
