@@ -38,6 +38,13 @@ Public Class AlarmTests
                                a.bDelete.PerformClick()
                                Assert.False(IO.File.Exists(file))
                                Assert.Empty(a.ListB.Items)
+
+                               a.bAdd.PerformClick()
+                               a.tname.Text = "Mum/Dad"
+                               a.bSave.PerformClick()
+                               Assert.Equal("Mum/Dad", IO.File.ReadAllLines(Path.Combine(folder, "Alarms", "Mum_Dad.sta"))(7))
+                               a.ListB.SelectedItem = "Mum_Dad"
+                               Assert.Equal("Mum/Dad", a.tname.Text)
                            End Sub)
                        f.lTime_Click(f.lTime, EventArgs.Empty)
                        f.bAlConfig.PerformClick()
@@ -55,6 +62,11 @@ Public Class AlarmTests
                                Later(Function() LibraryDialog() IsNot Nothing, Sub() LibraryDialog().Close())
                                a.cmbSound.SelectedIndex = 5
                                Assert.Equal(0, a.cmbSound.SelectedIndex)
+
+                               SAlarm.Default.AlarmSound = 5
+                               SAlarm.Default.AlarmSoundPath = CustomSound()
+                               Assert.False(ShowsLibraryDialog(Sub() a.bAdd.PerformClick()))
+                               Assert.Equal({"5", CustomSound()}, {CStr(a.cmbSound.SelectedIndex), a.tSPath.Text})
                            End Sub)
                        f.SetAlarmToolStripMenuItem.PerformClick()
                    End Sub)
@@ -94,6 +106,20 @@ Public Class AlarmTests
                        Assert.True(WaitFor(Function() rang, 15))
                        Assert.NotNull(Shown(Of fAlarm)())
                        Assert.Empty(f.pAlarms.Controls)
+
+                       ' A daily alarm loaded the day before, and one whose second no tick lands in.
+                       For Each loadedYesterday In {True, False}
+                           Dim due = Now.AddSeconds(2)
+                           WriteAlarm(folder, "Daily", True, due, True, 0)
+                           f.bGetAlarms_Click(f, EventArgs.Empty)
+                           Dim picker = f.pAlarms.Controls.Cast(Of DateTimePicker).Single()
+                           If loadedYesterday Then picker.Value = picker.Value.AddDays(-1) Else f.tAlarm.Enabled = False
+                           rang = False
+                           WhenShown(Of fAlarmRing)(Sub(ring) rang = ring.lAlarmName.Text = "Daily")
+                           WaitFor(Function() Now > due.AddSeconds(1.5), 5)
+                           f.tAlarm.Enabled = True
+                           Assert.True(WaitFor(Function() rang, 5), If(loadedYesterday, "loaded yesterday", "late tick"))
+                       Next
                    End Sub)
     End Sub
 

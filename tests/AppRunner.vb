@@ -88,6 +88,23 @@ Friend Module AppRunner
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Assembly Is GetType(Form).Assembly)
     End Function
 
+    ''' <summary>Runs action, cancelling each dialog of Windows Forms that it shows; True if one showed.</summary>
+    Friend Function ShowsLibraryDialog(action As Action) As Boolean
+        Dim done = False, shown = False
+        Dim cancel As Action = Nothing
+        cancel = Sub() Later(Function() done OrElse LibraryDialog() IsNot Nothing,
+                             Sub()
+                                 If done Then Return
+                                 shown = True
+                                 LibraryDialog().Close()
+                                 cancel()
+                             End Sub)
+        cancel()
+        action()
+        done = True
+        Return shown
+    End Function
+
     ''' <summary>Presses a button of the next message box, when it shows.</summary>
     Friend Sub Answer(button As String)
         Later(Function() MessageBoxButton(button) IsNot Nothing, Sub() MessageBoxButton(button).PerformClick())

@@ -54,6 +54,11 @@ End Module
 
 ''' <summary>Alarm files as fAlarm.bSave_Click writes them, for tests that need alarms.</summary>
 Friend Module AlarmFiles
+    ''' <summary>A sound file that exists, for the "Custom..." sound.</summary>
+    Friend Function CustomSound() As String
+        Return Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Sounds", "Ring.ssn")
+    End Function
+
     Friend Function WriteAlarm(folder As String, name As String, enabled As Boolean, time As Date, everyDay As Boolean, sound As Integer, Optional description As String = "") As String
         Dim file = Path.Combine(folder, "Alarms", name & ".sta")
         Directory.CreateDirectory(Path.GetDirectoryName(file))

@@ -97,6 +97,8 @@ Public Class ScheduleTests
                        Assert.Contains("Day after tomorrow : T2 (D2)", messages)
                        Assert.Contains(Today.AddDays(3).ToLongDateString() & " : T3 (D3)", messages)
                        Assert.False(IO.File.Exists(old))
+                       Raise(f.tSchedule, "OnTick", EventArgs.Empty)
+                       Assert.Equal(4, Application.OpenForms.OfType(Of fScheduleShow).Count())
                        Dim reminder = Application.OpenForms.OfType(Of fScheduleShow).First()
                        Dim start = reminder.Left
                        Assert.True(WaitFor(Function() reminder.Left <> start, 20))

@@ -35,6 +35,7 @@ Public Class SettingsTests
                                          s.Button9.PerformClick()
                                          Assert.Null(f.PanelBack.BackgroundImage)
                                          Assert.Equal(s.bkc.BackColor, f.PanelBack.BackColor)
+                                         Assert.Equal(0D, s.nmTheme.Value)
                                          s.bk2.PerformClick()
                                          AcceptLibraryDialog()
                                          s.bFont.PerformClick()
@@ -129,9 +130,14 @@ Public Class SettingsTests
     Public Sub DefaultButtonsResetTheFieldsWithoutSaving()
         NewDataFolder()
         SAlarm.Default.AlarmName = "Wake"
+        SAlarm.Default.AlarmSound = 5
+        SAlarm.Default.AlarmSoundPath = CustomSound()
+        STimer.Default.TimerSound = 5
+        STimer.Default.TimerSPath = CustomSound()
         SAlarm.Default.Save()
         RunElroVel(Sub(f)
-                       InSettings(f, Sub(s)
+                       Assert.False(ShowsLibraryDialog(Sub() InSettings(f, Sub(s)
+                                         Assert.Equal({5, 5}, {s.cmbSound.SelectedIndex, s.cmbTSound.SelectedIndex})
                                          s.nmMM.Value = 1
                                          s.nmDays.Value = 6
                                          s.cmbFday.SelectedIndex = 3
@@ -148,7 +154,7 @@ Public Class SettingsTests
                                          Assert.True(s.chkGetStart.Checked)
                                          Assert.Equal(Drawing.Color.FromArgb(255, 255, 128).ToArgb(), f.lTime.ForeColor.ToArgb())
                                          s.bclose.PerformClick()
-                                     End Sub)
+                                     End Sub)))
                        Assert.Equal("Wake", SAlarm.Default.AlarmName)
                    End Sub)
     End Sub

@@ -41,9 +41,12 @@ Public Class TimerTests
     <Fact>
     Public Sub AtZeroTheTimerStopsShowsItselfAndPlaysItsSound()
         NewDataFolder()
+        STimer.Default.TimerSound = 5
+        STimer.Default.TimerSPath = CustomSound()
         RunElroVel(Sub(f)
-                       f.SetTimerToolStripMenuItem.PerformClick()
+                       Assert.False(ShowsLibraryDialog(Sub() f.SetTimerToolStripMenuItem.PerformClick()))
                        Dim t = ElroVel.My.Forms.fTimer
+                       Assert.Equal({"5", CustomSound()}, {CStr(t.cmbSound.SelectedIndex), t.tSPath.Text})
                        t.nmMM.Value = 0
                        t.nmSS.Value = 2
                        t.cmbSound.SelectedIndex = 2

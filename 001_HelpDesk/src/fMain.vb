@@ -39,7 +39,7 @@ Public Class fMain
             ElseIf hPg = "/ALRing" Then
                 web.Navigate(currPath & "\FAQ.htm")
             ElseIf hPg = "/Calendar" Then
-                web.Navigate(currPath & "\Start.htm")
+                web.Navigate(currPath & "\Calendar.htm")
             ElseIf hPg = "/Schedule" Then
                 web.Navigate(currPath & "\Schedule.htm")
             ElseIf hPg = "/Start" Then
@@ -108,7 +108,8 @@ Public Class fMain
     End Sub
 
     Private Sub ListB_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListB.SelectedIndexChanged
-        web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
+        ' Clearing the list for a new search leaves no selection, and so no page to open.
+        If ListB.SelectedItem IsNot Nothing Then web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
     End Sub
 
 

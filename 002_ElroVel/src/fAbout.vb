@@ -27,15 +27,15 @@ Public Class fAbout
         Dim dSize As Double = My.Application.Info.WorkingSet
         If (dSize < 1024) Then
             lSize.Text = dSize.ToString
-            If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes"
+            If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " Bytes" Else lSize.Text = ": " & lSize.Text & " Bytes"
         ElseIf (dSize < 1048576) Then
             dSize = dSize / 1024
             lSize.Text = dSize.ToString
-            If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB"
+            If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " KB" Else lSize.Text = ": " & lSize.Text & " KB"
         ElseIf (dSize < 1073741824) Then
             dSize = dSize / 1048576
             lSize.Text = dSize.ToString
-            If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB"
+            If (lSize.Text.Length > 5) Then lSize.Text = ": " & lSize.Text.Remove(5, lSize.Text.Length - 5) & " MB" Else lSize.Text = ": " & lSize.Text & " MB"
         Else
             dSize = dSize / 1073741824
             lSize.Text = dSize.ToString
@@ -45,6 +45,8 @@ Public Class fAbout
                 Else
                     lSize.Text = ": " & lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
                 End If
+            Else
+                lSize.Text = ": " & lSize.Text & " GB"
             End If
         End If
 
@@ -114,6 +116,8 @@ Public Class fAbout
                 Else
                     lSize.Text = lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) & " GB"
                 End If
+            Else
+                lSize.Text = lSize.Text & " GB"
             End If
         End If
         lSize.Text = ": " & lSize.Text

@@ -106,8 +106,8 @@ Public Class fAlarm
         lAlarMode.Text = "Alarm is turned off"
         tdes.Clear()
         If SAlarm.Default.AlarmOnce Then rbOnce.Checked = True Else rbEvery.Checked = True
-        cmbSound.SelectedIndex = SAlarm.Default.AlarmSound
         tSPath.Text = SAlarm.Default.AlarmSoundPath
+        cmbSound.SelectedIndex = SAlarm.Default.AlarmSound
         If cmbSound.SelectedIndex = 5 Then
             tSPath.Enabled = True
             bSChange.Enabled = True
@@ -268,8 +268,9 @@ Public Class fAlarm
         Dim fpath As String
         Dim num, t As Integer
         ' An alarm loaded from the list is overwritten in place, so renaming it keeps the old file
-        ' name.
-        If tfilename.Text = Nothing Then fpath = My.Settings.Path & "\Alarms\" & tname.Text & ".sta" Else fpath = tfilename.Text
+        ' name. A new alarm's file is named after it, with "_" for each character that a file name
+        ' cannot hold; the file keeps the name itself.
+        If tfilename.Text = Nothing Then fpath = My.Settings.Path & "\Alarms\" & String.Join("_", tname.Text.Split(IO.Path.GetInvalidFileNameChars().Concat("\/").ToArray())) & ".sta" Else fpath = tfilename.Text
 
         Dim sw As New IO.StreamWriter(fpath)
         ' A new alarm (bDisable disabled) is saved as enabled. Otherwise the flag follows the

@@ -9,7 +9,7 @@ Public Class fAlarmRing
     End Sub
 
     Private Sub fAlarmRing_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If My.Computer.FileSystem.FileExists((fMain.currPath + "\Help Desk\Help.exe")) Then
+        If e.KeyCode = Keys.F1 AndAlso My.Computer.FileSystem.FileExists((fMain.currPath + "\Help Desk\Help.exe")) Then
             ' TopMost is cleared so the help window is not kept behind this form.
             Me.TopMost = False
             Shell(fMain.currPath + "\Help Desk\Help.exe" + " /ALRing", AppWinStyle.NormalFocus, False, -1)

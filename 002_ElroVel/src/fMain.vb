@@ -261,6 +261,9 @@ Public Class fMain
 
 #Region " Alarms"
 
+    ''' <summary>When tAlarm_Tick, or bGetAlarms_Click, last looked for due alarms.</summary>
+    Private alarmChecked As Date
+
     Friend Sub bGetAlarms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bGetAlarms.Click
         pAlarms.Controls.Clear()
         For Each file In My.Computer.FileSystem.GetFiles(My.Settings.Path & "\Alarms", FileIO.SearchOption.SearchAllSubDirectories, "*.sta")
@@ -291,6 +294,8 @@ Public Class fMain
 
             End If
         Next
+        ' Alarms count from now, so none that came while they were off or a ring showed rings late.
+        alarmChecked = Now
         If pAlarms.Controls.Count > 0 Then
             tAlarm.Enabled = True
         Else : tAlarm.Enabled = False
@@ -298,11 +303,16 @@ Public Class fMain
     End Sub
 
     Private Sub tAlarm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tAlarm.Tick
+        Dim since As Date = alarmChecked
+        alarmChecked = Now
         For Each ctl In pAlarms.Controls
             Dim y As DateTimePicker = CType(ctl, DateTimePicker)
-            ' Compared as text to the second, so an alarm fires only if a 1000 ms tick lands
-            ' inside that second.
-            If y.Value.ToString = Now.ToString Then
+            ' Only the picker's time of day counts: the alarm was last due at that time today, or
+            ' yesterday if that is still to come. It rings if that was since the last tick, so
+            ' neither a late tick nor a new day skips it.
+            Dim due As Date = alarmChecked.Date.Add(y.Value.TimeOfDay)
+            If due > alarmChecked Then due = due.AddDays(-1)
+            If due > since Then
                 ' Stopped before the modal dialog so later ticks cannot open the ring form again
                 ' while it is shown.
                 tAlarm.Enabled = False
@@ -438,9 +448,9 @@ Public Class fMain
                 pTasks.Controls.Add(g)
             End If
         Next
-        ' Ticks at once so reminders appear without waiting 2000 ms, but not while the default
-        ' fScheduleShow is open.
-        If pTasks.Controls.Count > 0 And fScheduleShow.Visible = False Then
+        ' Ticks at once so reminders appear without waiting 2000 ms, but not while a reminder that
+        ' tTasks_Tick opened is still open.
+        If pTasks.Controls.Count > 0 And Not Application.OpenForms.OfType(Of fScheduleShow).Any() Then
             tTasks.Enabled = True
             tTasks_Tick(sender, e)
         Else : tTasks.Enabled = False

@@ -43,8 +43,8 @@ Public Class fSettings
         ' The stored index must be 0-5 (or -1), or SelectedIndex throws. Setting it fires
         ' cmbSound_SelectedIndexChanged. Index 5 with a missing file opens the file picker while
         ' the form loads.
-        cmbSound.SelectedIndex = SAlarm.Default.AlarmSound
         tSPath.Text = SAlarm.Default.AlarmSoundPath
+        cmbSound.SelectedIndex = SAlarm.Default.AlarmSound
         chkFullAlarm.Checked = SAlarm.Default.FullScreen
         ' Preview is turned on only after the sound indexes are set. chkPre starts unchecked, so
         ' loading the form plays no sound.
@@ -54,8 +54,8 @@ Public Class fSettings
         nmHH.Value = STimer.Default.HH
         nmMM.Value = STimer.Default.MM
         nmSS.Value = STimer.Default.SS
-        cmbTSound.SelectedIndex = STimer.Default.TimerSound
         tTPath.Text = STimer.Default.TimerSPath
+        cmbTSound.SelectedIndex = STimer.Default.TimerSound
         chkPre2.Checked = True
 
         'Schedule
@@ -104,10 +104,12 @@ Public Class fSettings
     End Sub
 
     Private Sub bclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click
-        ' The calendar is closed only if it was hidden when this window opened.
+        ' The calendar is closed, and the clock background hidden, only if it was hidden when this
+        ' window opened.
         If calshow = False Then
             fCalDesk.Close()
         End If
+        If timeshow = False Then fMain.PanelBack.Visible = False
         Close()
     End Sub
     Private Sub bc1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bc1.Click
@@ -177,6 +179,7 @@ Public Class fSettings
             ' The image must be cleared, or it would cover the custom colour.
             fMain.PanelBack.BackgroundImage = Nothing
             fMain.PanelBack.BackColor = bkc.BackColor
+            nmTheme.Value = 0
         End If
     End Sub
 

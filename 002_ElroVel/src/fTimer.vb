@@ -50,8 +50,8 @@ Public Class fTimer
         nmHH.Value = STimer.Default.HH
         nmMM.Value = STimer.Default.MM
         nmSS.Value = STimer.Default.SS
-        cmbSound.SelectedIndex = STimer.Default.TimerSound
         tSPath.Text = STimer.Default.TimerSPath
+        cmbSound.SelectedIndex = STimer.Default.TimerSound
         ' Preview is switched on only after the saved settings are applied, so loading them plays
         ' no sound.
         chkPre.Checked = True
