@@ -104,7 +104,7 @@ Public Class fSettings
     End Sub
 
     Private Sub bclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click
-        ' The calendar is closed, and the clock background hidden, only if it was hidden when this
+        ' The calendar is closed, and the clock background hidden, only if each was hidden when this
         ' window opened.
         If calshow = False Then
             fCalDesk.Close()
