@@ -54,7 +54,7 @@ Public Class fAbout
         pIcon.BackgroundImage = i.ToBitmap
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
 
@@ -62,7 +62,7 @@ Public Class fAbout
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fAbout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' A disabled sys marks a drag in progress, so a release without a matching press on the
         ' form does nothing.
         If (sys.Enabled = False) Then

@@ -36,14 +36,14 @@ Public Class fAlarm
     ''' Dragging the borderless form: the grab point is kept in the hidden X and Y boxes, and
     ''' sys.Enabled = False marks a drag in progress.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fAlarm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fAlarm_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             ' The form moves by the release point minus the grab point. For example, a grab at

@@ -30,14 +30,14 @@ Public Class fAlarmRing
     ''' <summary>
     ''' X and Y keep the grab point; sys stays disabled while a drag is in progress.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fAlarmRing_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Me.X.Text = e.Location.X
         Me.Y.Text = e.Location.Y
         Me.sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fAlarmRing_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If Not Me.sys.Enabled Then
             Me.Cursor = Cursors.Arrow
             ' Press at (10,5) and release at (40,25) moves the form 30 right and 20 down.

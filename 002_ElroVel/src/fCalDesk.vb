@@ -70,14 +70,14 @@ Public Class fCalDesk
         Me.Opacity = SCalendar.Default.Opacity / 100
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fCalDesk_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         Me.X.Text = e.Location.X
         Me.Y.Text = e.Location.Y
         Me.sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fCalDesk_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If Me.sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             Me.Left = Me.Left + (e.Location.X - Me.X.Text)

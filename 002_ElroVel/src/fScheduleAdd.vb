@@ -9,7 +9,7 @@ Public Class fScheduleAdd
 
     End Sub
 
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub fScheduleAdd_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         X.Text = e.Location.X
         Y.Text = e.Location.Y
@@ -21,7 +21,7 @@ Public Class fScheduleAdd
 
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub fScheduleAdd_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
 
         If Not sys.Enabled Then
             Me.Cursor = Cursors.Arrow

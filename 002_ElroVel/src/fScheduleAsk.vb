@@ -13,13 +13,13 @@ Public Class fScheduleAsk
     ''' A disabled sys button marks a drag in progress, so a release with no matching press does not
     ''' move the form.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fScheduleAsk_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fScheduleAsk_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If Not sys.Enabled Then
             Me.Cursor = Cursors.Arrow
             ' Moves the form by how far the mouse travelled between press and release; e.g. a

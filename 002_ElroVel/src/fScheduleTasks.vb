@@ -55,7 +55,7 @@ Public Class fScheduleTasks
     ''' The form has no border, so dragging is done by hand: X and Y keep the press point, and
     ''' sys.Enabled = False marks a drag in progress.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fScheduleTasks_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
 
@@ -64,7 +64,7 @@ Public Class fScheduleTasks
     End Sub
 
 
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fScheduleTasks_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
 
         If sys.Enabled = False Then
 

@@ -66,14 +66,14 @@ Public Class fTimer
     ''' With no border, X, Y and sys hold drag state: X and Y keep the press point and a disabled
     ''' sys marks a drag in progress.
     ''' </summary>
-    Private Sub fMain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fTimer_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = CStr(e.Location.X)
         Y.Text = CStr(e.Location.Y)
         sys.Enabled = False
         Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fTimer_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Cursor = Cursors.Arrow
             ' The window moves by release minus press, e.g. pressing at 10 and releasing at 30
