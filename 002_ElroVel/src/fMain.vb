@@ -356,7 +356,7 @@ Public Class fMain
 #End Region
 
 #Region "Hide"
-    Friend Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHide.Click
+    Friend Sub MenuHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHide.Click
         ' The menu text is the hide state: "Hide clock" means the clock is showing. The tray
         ' double-click handler below repeats this toggle and must stay in step with it.
         If MenuHide.Text = "Hide clock" Then
@@ -406,7 +406,7 @@ Public Class fMain
         fTimer.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         bTaskConfig_Click(sender, e)
     End Sub
 
@@ -546,7 +546,7 @@ Public Class fMain
     Private Sub tClockHider_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tClockHider.Tick
         ' One-shot at load: with HideClock saved, the toggle runs once while the text still reads
         ' "Hide clock". That hides the clock to the tray.
-        ToolStripMenuItem2_Click(sender, e)
+        MenuHide_Click(sender, e)
         tClockHider.Enabled = False
     End Sub
 

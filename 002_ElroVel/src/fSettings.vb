@@ -136,7 +136,7 @@ Public Class fSettings
     Private Sub bc8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bc8.Click
         fMain.lTime.ForeColor = bc8.BackColor
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSelect.Click
+    Private Sub BSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSelect.Click
         clrD.Color = Bcc.BackColor
         If clrD.ShowDialog = Windows.Forms.DialogResult.OK Then
             Bcc.BackColor = clrD.Color
@@ -195,7 +195,7 @@ Public Class fSettings
         fMain.Left = 0
     End Sub
 
-    Private Sub BRight_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BRight.Click
+    Private Sub BRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BRight.Click
         ' Right edge of the primary screen. For example, 1920 - 300 = 1620 for a 300-wide clock.
         fMain.Left = My.Computer.Screen.Bounds.Width - fMain.Width
     End Sub
