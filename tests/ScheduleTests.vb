@@ -145,7 +145,7 @@ Public Class ScheduleTests
                                                       a.bOK.PerformClick()
                                                   End Sub)
                        WhenShown(Of fScheduleTasks)(Sub(t) Assert.Equal(day.ToString("dd-MM-yyyy"), Row(t.ListB, "Trip").SubItems(1).Text))
-                       calendar.ViewCalenderToolStripMenuItem.PerformClick()
+                       calendar.AddTaskToolStripMenuItem.PerformClick()
                    End Sub)
     End Sub
 

@@ -18,10 +18,10 @@ Public Class TimerTests
                        Assert.True(WaitFor(Function() t.lTime.Text = "00:59:59", 3))
                        Assert.True(WaitFor(Function() t.lTime.Text = "00:59:58", 3))
 
-                       t.bPasue.PerformClick()
+                       t.bPause.PerformClick()
                        Assert.False(t.tmrMain.Enabled)
-                       Assert.Equal("Start", t.bPasue.Text)
-                       t.bPasue.PerformClick()
+                       Assert.Equal("Start", t.bPause.Text)
+                       t.bPause.PerformClick()
                        Assert.True(t.tmrMain.Enabled)
 
                        t.Button1.PerformClick()

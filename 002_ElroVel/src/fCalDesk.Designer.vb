@@ -27,7 +27,7 @@ Partial Class fCalDesk
         Me.RightClickMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ViewCalenderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddTaskToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -60,7 +60,7 @@ Partial Class fCalDesk
         'RightClickMenu
         '
         Me.RightClickMenu.BackColor = System.Drawing.Color.Ivory
-        Me.RightClickMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripSeparator3, Me.ViewCalenderToolStripMenuItem, Me.ToolStripMenuItem2, Me.ToolStripSeparator1, Me.SettingsToolStripMenuItem, Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
+        Me.RightClickMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripSeparator3, Me.AddTaskToolStripMenuItem, Me.ToolStripMenuItem2, Me.ToolStripSeparator1, Me.SettingsToolStripMenuItem, Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
         Me.RightClickMenu.Name = "RightClickMenu"
         Me.RightClickMenu.ShowImageMargin = False
         Me.RightClickMenu.Size = New System.Drawing.Size(160, 198)
@@ -77,11 +77,11 @@ Partial Class fCalDesk
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(156, 6)
         '
-        'ViewCalenderToolStripMenuItem
+        'AddTaskToolStripMenuItem
         '
-        Me.ViewCalenderToolStripMenuItem.Name = "ViewCalenderToolStripMenuItem"
-        Me.ViewCalenderToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
-        Me.ViewCalenderToolStripMenuItem.Text = "Add a task..."
+        Me.AddTaskToolStripMenuItem.Name = "AddTaskToolStripMenuItem"
+        Me.AddTaskToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
+        Me.AddTaskToolStripMenuItem.Text = "Add a task..."
         '
         'ToolStripMenuItem2
         '
@@ -198,7 +198,7 @@ Partial Class fCalDesk
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewCalenderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddTaskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tOpacity As System.Windows.Forms.Timer
 End Class

@@ -100,7 +100,7 @@ Public Class fCalDesk
         Calendar.SelectionStart = Today.Date
     End Sub
 
-    Private Sub AddCalenderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewCalenderToolStripMenuItem.Click
+    Private Sub AddTaskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddTaskToolStripMenuItem.Click
         ' The task dialog opens with the date selected in the calendar.
         fScheduleTasks.DeDate.Value = Calendar.SelectionStart
         fScheduleTasks.DeDate.Enabled = True

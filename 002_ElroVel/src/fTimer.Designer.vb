@@ -35,7 +35,7 @@ Partial Class fTimer
         Me.bTmrCancel = New System.Windows.Forms.Button
         Me.bStart = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
-        Me.bPasue = New System.Windows.Forms.Button
+        Me.bPause = New System.Windows.Forms.Button
         Me.X = New System.Windows.Forms.TextBox
         Me.Y = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
@@ -209,19 +209,19 @@ Partial Class fTimer
         Me.ToolTip.SetToolTip(Me.Button1, "Chnage timer")
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'bPasue
+        'bPause
         '
-        Me.bPasue.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.bPasue.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bPasue.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bPasue.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.bPasue.Location = New System.Drawing.Point(268, 198)
-        Me.bPasue.Name = "bPasue"
-        Me.bPasue.Size = New System.Drawing.Size(75, 23)
-        Me.bPasue.TabIndex = 110
-        Me.bPasue.Text = "Pause"
-        Me.ToolTip.SetToolTip(Me.bPasue, "Play/Pasue")
-        Me.bPasue.UseVisualStyleBackColor = True
+        Me.bPause.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.bPause.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bPause.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bPause.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.bPause.Location = New System.Drawing.Point(268, 198)
+        Me.bPause.Name = "bPause"
+        Me.bPause.Size = New System.Drawing.Size(75, 23)
+        Me.bPause.TabIndex = 110
+        Me.bPause.Text = "Pause"
+        Me.ToolTip.SetToolTip(Me.bPause, "Play/Pasue")
+        Me.bPause.UseVisualStyleBackColor = True
         '
         'X
         '
@@ -411,7 +411,7 @@ Partial Class fTimer
         Me.PanelTimer.BackgroundImage = My.Resources.Resources.BackAll
         Me.PanelTimer.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PanelTimer.Controls.Add(Me.Button1)
-        Me.PanelTimer.Controls.Add(Me.bPasue)
+        Me.PanelTimer.Controls.Add(Me.bPause)
         Me.PanelTimer.Controls.Add(Me.lTime)
         Me.PanelTimer.Controls.Add(Me.Label6)
         Me.PanelTimer.Dock = System.Windows.Forms.DockStyle.Fill
@@ -518,7 +518,7 @@ Partial Class fTimer
     Friend WithEvents PanelTimer As System.Windows.Forms.Panel
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents bPasue As System.Windows.Forms.Button
+    Friend WithEvents bPause As System.Windows.Forms.Button
     Friend WithEvents lTime As System.Windows.Forms.Label
     Friend WithEvents tmrMain As System.Windows.Forms.Timer
     Friend WithEvents TrayIcon As System.Windows.Forms.NotifyIcon

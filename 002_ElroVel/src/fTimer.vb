@@ -133,15 +133,15 @@ Public Class fTimer
         bOK.Enabled = True
     End Sub
 
-    Private Sub BPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPasue.Click
-        If bPasue.Text = "Pause" Then
-            bPasue.Text = "Start"
+    Private Sub BPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPause.Click
+        If bPause.Text = "Pause" Then
+            bPause.Text = "Start"
             tmrMain.Enabled = False
             ' While paused, background mode is unavailable, because bOK closes the form when the
             ' timer is off.
             bOK.Enabled = False
         Else
-            bPasue.Text = "Pause"
+            bPause.Text = "Pause"
             tmrMain.Enabled = True
             bOK.Enabled = True
         End If
