@@ -66,8 +66,8 @@ Public Class fMain
             Cursor = Cursors.Arrow
             ' The window moves only on release, by the gap between the press and release points.
             ' Pressed at (100, 20) and released at (160, 50), it shifts 60 right and 30 down.
-            Left += e.Location.X - CDbl(X.Text)
-            Top += e.Location.Y - CDbl(Y.Text)
+            Left += e.Location.X - X.Text
+            Top += e.Location.Y - Y.Text
             SYS.Enabled = True
         End If
     End Sub

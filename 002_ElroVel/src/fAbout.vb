@@ -70,8 +70,8 @@ Public Class fAbout
             ' The window moves only on release, by the distance between the press point stored in
             ' X and Y and the release point. For example, press at (10, 10) and release at (60,
             ' 30): the window shifts 50 right and 20 down.
-            Me.Left = Me.Left + (e.Location.X - CDbl(X.Text))
-            Me.Top = Me.Top + (e.Location.Y - CDbl(Y.Text))
+            Me.Left = Me.Left + (e.Location.X - X.Text)
+            Me.Top = Me.Top + (e.Location.Y - Y.Text)
             sys.Enabled = True
         End If
     End Sub

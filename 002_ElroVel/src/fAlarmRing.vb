@@ -9,7 +9,7 @@ Public Class fAlarmRing
     End Sub
 
     Private Sub fAlarmRing_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F1 AndAlso My.Computer.FileSystem.FileExists((fMain.currPath + "\Help Desk\Help.exe")) Then
+        If e.KeyCode = Keys.F1 AndAlso My.Computer.FileSystem.FileExists(fMain.currPath + "\Help Desk\Help.exe") Then
             ' TopMost is cleared so the help window is not kept behind this form.
             Me.TopMost = False
             Shell(fMain.currPath + "\Help Desk\Help.exe" + " /ALRing", AppWinStyle.NormalFocus, False, -1)
@@ -21,9 +21,9 @@ Public Class fAlarmRing
             Me.WindowState = FormWindowState.Maximized
         End If
 
-        picAlarm.BackgroundImage = My.Resources.Resources.Alarm.ToBitmap
-        bOK.Image = (New Icon(My.Resources.Resources.OK, 3, 3)).ToBitmap
-        Me.Icon = My.Resources.Resources.Alarm
+        picAlarm.BackgroundImage = My.Resources.Alarm.ToBitmap
+        bOK.Image = (New Icon(My.Resources.OK, 3, 3)).ToBitmap
+        Me.Icon = My.Resources.Alarm
         bRing_Click(sender, e)
     End Sub
 
@@ -41,8 +41,8 @@ Public Class fAlarmRing
         If Not Me.sys.Enabled Then
             Me.Cursor = Cursors.Arrow
             ' Press at (10,5) and release at (40,25) moves the form 30 right and 20 down.
-            Me.Left = CInt(Me.Left + (e.Location.X - CDbl(Me.X.Text)))
-            Me.Top = CInt(Me.Top + (e.Location.Y - CDbl(Me.Y.Text)))
+            Me.Left = Me.Left + (e.Location.X - Me.X.Text)
+            Me.Top = Me.Top + (e.Location.Y - Me.Y.Text)
             Me.sys.Enabled = True
         End If
     End Sub

@@ -18,25 +18,25 @@ Public Class fMain
         End If
         Me.Height = 25
         TrayIcon.Icon = Me.Icon
-        picAlarm.BackgroundImage = (My.Resources.Alarm).ToBitmap
-        PicTimer.BackgroundImage = (My.Resources.TimerIcon).ToBitmap
-        PicTask.BackgroundImage = (My.Resources.Shedule).ToBitmap
+        picAlarm.BackgroundImage = My.Resources.Alarm.ToBitmap
+        PicTimer.BackgroundImage = My.Resources.TimerIcon.ToBitmap
+        PicTask.BackgroundImage = My.Resources.Shedule.ToBitmap
 
         ' The Icon constructor picks the image in the icon closest to the requested size.
-        Dim a As New Icon((My.Resources.Alarm), 3, 3)
+        Dim a As New Icon(My.Resources.Alarm, 3, 3)
         bAlConfig.Image = a.ToBitmap
-        Dim b As New Icon((My.Resources.Disabled), 3, 3)
+        Dim b As New Icon(My.Resources.Disabled, 3, 3)
         bAlOff.Image = b.ToBitmap
         bTmrOff.Image = b.ToBitmap
-        Dim c As New Icon((My.Resources.TimerIcon), 3, 3)
+        Dim c As New Icon(My.Resources.TimerIcon, 3, 3)
         bTnrConfig.Image = c.ToBitmap
-        Dim d As New Icon((My.Resources.Shedule), 3, 3)
+        Dim d As New Icon(My.Resources.Shedule, 3, 3)
         bTaskConfig.Image = d.ToBitmap
-        Dim f As New Icon((My.Resources.Calender), 3, 3)
+        Dim f As New Icon(My.Resources.Calender, 3, 3)
         bCalender.Image = f.ToBitmap
-        Dim g As New Icon((My.Resources.Settings), 16, 16)
+        Dim g As New Icon(My.Resources.Settings, 16, 16)
         bSet.Image = g.ToBitmap
-        Dim h As New Icon((My.Resources.Help), 16, 16)
+        Dim h As New Icon(My.Resources.Help, 16, 16)
         bHelp.Image = h.ToBitmap
 
         ' Both folders must exist before bGetAlarms_Click and bGetTasks_Click run, because
@@ -527,7 +527,7 @@ Public Class fMain
         lTime.Font = SClock.Default.Font
         PanelBack.BackColor = SClock.Default.BackColor
         ' Theme values outside 0 to 5 leave the current background image in place.
-        Select Case CInt(SClock.Default.Theme)
+        Select Case SClock.Default.Theme
             Case 0 : PanelBack.BackgroundImage = Nothing
             Case 1 : PanelBack.BackgroundImage = My.Resources.Bk1
             Case 2 : PanelBack.BackgroundImage = My.Resources.bk2

@@ -11,14 +11,14 @@ Public Class fScheduleShow
         Dim LStreamReader As IO.StreamReader = New IO.StreamReader(LFileName)
         'Read Body
         Dim TitleNote As String = LStreamReader.ReadLine
-        Dim DayScheduleDD As Long = CLng(LStreamReader.ReadLine)
-        Dim DayScheduleMM As Long = CLng(LStreamReader.ReadLine)
-        Dim DayScheduleYYYY As Integer = CInt(LStreamReader.ReadLine)
+        Dim DayScheduleDD As Long = LStreamReader.ReadLine
+        Dim DayScheduleMM As Long = LStreamReader.ReadLine
+        Dim DayScheduleYYYY As Integer = LStreamReader.ReadLine
         Dim TimeScheduleHH As Integer = Today.Hour
         Dim TimeScheduleIM As Integer = Today.Minute
         Dim TimeScheduleSS As Integer = Today.Second
         Dim DescriptionNote As String = LStreamReader.ReadLine
-        TP.Value = New DateTime(DayScheduleYYYY, CInt(DayScheduleMM), CInt(DayScheduleDD), TimeScheduleHH, TimeScheduleIM, TimeScheduleSS)
+        TP.Value = New DateTime(DayScheduleYYYY, DayScheduleMM, DayScheduleDD, TimeScheduleHH, TimeScheduleIM, TimeScheduleSS)
         LStreamReader.Close()
 
         ' Today has no time of day, so the hour, minute and second above are zero and TP.Value is

@@ -67,8 +67,8 @@ Public Class fTimer
     ''' sys marks a drag in progress.
     ''' </summary>
     Private Sub fTimer_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        X.Text = CStr(e.Location.X)
-        Y.Text = CStr(e.Location.Y)
+        X.Text = e.Location.X
+        Y.Text = e.Location.Y
         sys.Enabled = False
         Cursor = Cursors.SizeAll
     End Sub
@@ -78,8 +78,8 @@ Public Class fTimer
             Cursor = Cursors.Arrow
             ' The window moves by release minus press, e.g. pressing at 10 and releasing at 30
             ' moves it 20 pixels.
-            Left = CInt(Left + (e.Location.X - CDbl(X.Text)))
-            Top = CInt(Top + (e.Location.Y - CDbl(Y.Text)))
+            Left = Left + (e.Location.X - X.Text)
+            Top = Top + (e.Location.Y - Y.Text)
             sys.Enabled = True
         End If
 
@@ -123,7 +123,7 @@ Public Class fTimer
         Dim TimerDisSS As String = CStr(nmSS.Value)
         If nmSS.Value < 10 Then TimerDisSS = "0" + CStr(nmSS.Value)
 
-        lTime.Text = CStr(TimerDisplay + ":" + TimerDisMM + ":" + TimerDisSS)
+        lTime.Text = TimerDisplay + ":" + TimerDisMM + ":" + TimerDisSS
     End Sub
 
     Private Sub bStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bStart.Click
