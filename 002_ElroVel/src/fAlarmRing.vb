@@ -66,10 +66,10 @@ Public Class fAlarmRing
         ' shown.
         Dim sr As New System.IO.StreamReader(tfilename.Text)
 
-        Dim slun As String = sr.ReadLine()
-        slun = sr.ReadLine()
-        slun = sr.ReadLine()
-        slun = sr.ReadLine()
+        sr.ReadLine()
+        sr.ReadLine()
+        sr.ReadLine()
+        sr.ReadLine()
         ' The first four lines are skipped; a fifth line of "0" marks the alarm to be switched off
         ' after this ring.
         If sr.ReadLine = "0" Then deactivate = True
@@ -77,7 +77,7 @@ Public Class fAlarmRing
         Dim alarmsound As Integer = CInt(sr.ReadLine())
         ' The seventh line is a custom sound path, used only when the sound number is outside 0 to
         ' 4.
-        slun = sr.ReadLine()
+        Dim soundPath As String = sr.ReadLine()
 
         If alarmsound = 0 Then
             My.Computer.Audio.Play(currpath + "\Sounds\Ring.ssn", AudioPlayMode.BackgroundLoop)
@@ -90,8 +90,8 @@ Public Class fAlarmRing
         ElseIf alarmsound = 4 Then
             My.Computer.Audio.Play(currpath + "\Sounds\Silent.ssn", AudioPlayMode.BackgroundLoop)
         Else
-            If My.Computer.FileSystem.FileExists(slun) Then
-                My.Computer.Audio.Play(slun, AudioPlayMode.BackgroundLoop)
+            If My.Computer.FileSystem.FileExists(soundPath) Then
+                My.Computer.Audio.Play(soundPath, AudioPlayMode.BackgroundLoop)
             Else
                 My.Computer.Audio.Play(currpath + "\Sounds\Ring.ssn", AudioPlayMode.BackgroundLoop)
             End If

@@ -279,7 +279,7 @@ Public Class fMain
                 ' The first line is read and discarded because it holds the flag; only the time
                 ' lines are used.
                 Dim sr As New StreamReader(file)
-                Dim x As String = sr.ReadLine
+                sr.ReadLine()
                 Dim day As Long = Today.Day
                 Dim month As Long = Today.Month
                 Dim year As Integer = Today.Year
@@ -424,7 +424,7 @@ Public Class fMain
             g.Width = 100
             g.Value = Today.Date
             Dim sr As New StreamReader(file)
-            Dim x As String = sr.ReadLine
+            sr.ReadLine()
             ' Task files skip the first line, then hold day, month and year, each on its own line.
             Dim day As Long = sr.ReadLine
             Dim month As Long = sr.ReadLine

@@ -56,8 +56,6 @@ Public Class fScheduleShow
         Dim RandomTop As Random = New Random()
         Me.Top = RandomTop.Next(My.Computer.Screen.Bounds.Height - Me.Height)
         tmrPos.Enabled = False
-        Dim FormLeft As Integer = My.Computer.Screen.Bounds.Width
-        tmrPos.Enabled = False
         tMove.Enabled = True
     End Sub
 
