@@ -27,8 +27,8 @@ Public Class fAlarm
         bSave.Image = tSaveicon.ToBitmap
         bDelete.Image = tDelicon.ToBitmap
 
-        Dim repte As New Icon(My.Resources.Help, 16, 16)
-        bHelp.Image = repte.ToBitmap
+        Dim tHelpicon As New Icon(My.Resources.Help, 16, 16)
+        bHelp.Image = tHelpicon.ToBitmap
         chkPre.Checked = True
     End Sub
 
@@ -203,14 +203,14 @@ Public Class fAlarm
             Dim sr As New IO.StreamReader(fpath)
             If sr.ReadLine() = "1" Then
                 pIcon.BackgroundImage = My.Resources.OK.ToBitmap
-                Dim tOiocon As New Icon(My.Resources.Disabled, 3, 3)
-                bDisable.Image = tOiocon.ToBitmap
+                Dim tDisableicon As New Icon(My.Resources.Disabled, 3, 3)
+                bDisable.Image = tDisableicon.ToBitmap
                 bDisable.Text = "Disable"
                 lAlarMode.Text = "Alarm is turned on"
             Else
                 pIcon.BackgroundImage = My.Resources.Disabled.ToBitmap
-                Dim tOiocon As New Icon(My.Resources.OK, 3, 3)
-                bDisable.Image = tOiocon.ToBitmap
+                Dim tDisableicon As New Icon(My.Resources.OK, 3, 3)
+                bDisable.Image = tDisableicon.ToBitmap
                 bDisable.Text = "Enable"
                 lAlarMode.Text = "Alarm is turned off"
             End If
@@ -251,14 +251,14 @@ Public Class fAlarm
     Private Sub bDisable_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bDisable.Click
         If bDisable.Text = "Disable" Then
             pIcon.BackgroundImage = My.Resources.Disabled.ToBitmap
-            Dim tOiocon As New Icon(My.Resources.OK, 3, 3)
-            bDisable.Image = tOiocon.ToBitmap
+            Dim tDisableicon As New Icon(My.Resources.OK, 3, 3)
+            bDisable.Image = tDisableicon.ToBitmap
             bDisable.Text = "Enable"
             lAlarMode.Text = "Alarm is turned off"
         Else
             pIcon.BackgroundImage = My.Resources.OK.ToBitmap
-            Dim tOiocon As New Icon(My.Resources.Disabled, 3, 3)
-            bDisable.Image = tOiocon.ToBitmap
+            Dim tDisableicon As New Icon(My.Resources.Disabled, 3, 3)
+            bDisable.Image = tDisableicon.ToBitmap
             bDisable.Text = "Disable"
             lAlarMode.Text = "Alarm is turned on"
         End If

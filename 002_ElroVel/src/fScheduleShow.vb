@@ -15,10 +15,10 @@ Public Class fScheduleShow
         Dim DayScheduleMM As Long = LStreamReader.ReadLine
         Dim DayScheduleYYYY As Integer = LStreamReader.ReadLine
         Dim TimeScheduleHH As Integer = Today.Hour
-        Dim TimeScheduleIM As Integer = Today.Minute
+        Dim TimeScheduleMM As Integer = Today.Minute
         Dim TimeScheduleSS As Integer = Today.Second
         Dim DescriptionNote As String = LStreamReader.ReadLine
-        TP.Value = New DateTime(DayScheduleYYYY, DayScheduleMM, DayScheduleDD, TimeScheduleHH, TimeScheduleIM, TimeScheduleSS)
+        TP.Value = New DateTime(DayScheduleYYYY, DayScheduleMM, DayScheduleDD, TimeScheduleHH, TimeScheduleMM, TimeScheduleSS)
         LStreamReader.Close()
 
         ' Today has no time of day, so the hour, minute and second above are zero and TP.Value is

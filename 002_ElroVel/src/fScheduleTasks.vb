@@ -28,17 +28,17 @@ Public Class fScheduleTasks
 
         bRefresh_Click(sender, e)
 
-        Dim a_ As System.Drawing.Icon
-        a_ = New System.Drawing.Icon(My.Resources.add, 3, 3)
-        bAdd.Image = a_.ToBitmap
-        a_ = New System.Drawing.Icon(My.Resources.Edit, 3, 3)
-        bEdit.Image = a_.ToBitmap
-        a_ = New System.Drawing.Icon(My.Resources.remove, 3, 3)
-        bDelete.Image = a_.ToBitmap
-        a_ = New System.Drawing.Icon(My.Resources.Save, 3, 3)
-        bOK.Image = a_.ToBitmap
-        a_ = New System.Drawing.Icon(My.Resources.Help, 16, 16)
-        bHelp.Image = a_.ToBitmap
+        Dim ico As System.Drawing.Icon
+        ico = New System.Drawing.Icon(My.Resources.add, 3, 3)
+        bAdd.Image = ico.ToBitmap
+        ico = New System.Drawing.Icon(My.Resources.Edit, 3, 3)
+        bEdit.Image = ico.ToBitmap
+        ico = New System.Drawing.Icon(My.Resources.remove, 3, 3)
+        bDelete.Image = ico.ToBitmap
+        ico = New System.Drawing.Icon(My.Resources.Save, 3, 3)
+        bOK.Image = ico.ToBitmap
+        ico = New System.Drawing.Icon(My.Resources.Help, 16, 16)
+        bHelp.Image = ico.ToBitmap
 
         ' The stored preference overrides the designer's Checked = True.
         chkOldTasks.Checked = SSchedule.Default.RemoveOld
@@ -224,13 +224,13 @@ Public Class fScheduleTasks
 
             ' The five lines written here (title, day, month, year, description) are the order
             ' bRefresh_Click reads back.
-            Dim swritter As New StreamWriter(My.Settings.Path + "\Tasks\" & startFile & ".sts")
-            swritter.WriteLine(filename)
-            swritter.WriteLine(day)
-            swritter.WriteLine(month)
-            swritter.WriteLine(year)
-            swritter.WriteLine(des)
-            swritter.Close()
+            Dim swriter As New StreamWriter(My.Settings.Path + "\Tasks\" & startFile & ".sts")
+            swriter.WriteLine(filename)
+            swriter.WriteLine(day)
+            swriter.WriteLine(month)
+            swriter.WriteLine(year)
+            swriter.WriteLine(des)
+            swriter.Close()
         Next
 
         SSchedule.Default.RemoveOld = chkOldTasks.Checked
@@ -255,18 +255,18 @@ Public Class fScheduleTasks
 
     Private Sub bEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bEdit.Click
         Dim idx As Integer
-        Dim nx As String
+        Dim itemName As String
 
-        ' If several rows are selected, the last one wins. With none selected, nx stays Nothing,
-        ' which equals vbNullString in VB.
+        ' If several rows are selected, the last one wins. With none selected, itemName stays
+        ' Nothing, which equals vbNullString in VB.
         For Each item As ListViewItem In ListB.Items
             If (item.Selected = True) Then
-                nx = item.Text
+                itemName = item.Text
                 idx = item.Index
             End If
         Next
 
-        If nx = vbNullString Then
+        If itemName = vbNullString Then
             MsgBox("Please select a item to edit", MsgBoxStyle.Information, "Edit task")
         Else
             ' Disposing the default instance makes the next reference create a fresh fScheduleAdd,
@@ -276,11 +276,11 @@ Public Class fScheduleTasks
             fScheduleAdd.tName.Text = ListB.Items.Item(idx).Text
             fScheduleAdd.tDes.Text = ListB.Items.Item(idx).SubItems(2).Text
 
-            Dim datee As String = ListB.Items.Item(idx).SubItems(1).Text
+            Dim dateText As String = ListB.Items.Item(idx).SubItems(1).Text
 
-            Dim nowDay As Long = datee.Substring(0, 2)
-            Dim nowMonth As Long = datee.Substring(3, 2)
-            Dim nowYear As Integer = datee.Substring(6, 4)
+            Dim nowDay As Long = dateText.Substring(0, 2)
+            Dim nowMonth As Long = dateText.Substring(3, 2)
+            Dim nowYear As Integer = dateText.Substring(6, 4)
 
             fScheduleAdd.DPDate.Value = New Date(nowYear, nowMonth, nowDay)
 
@@ -323,19 +323,19 @@ Public Class fScheduleTasks
 
         Dim idx As Integer
 
-        Dim nx As String
+        Dim itemName As String
 
         For Each item As ListViewItem In ListB.Items
             If (item.Selected = True) Then
-                nx = item.Text
+                itemName = item.Text
                 idx = item.Index
             End If
         Next
 
-        If nx = vbNullString Then
+        If itemName = vbNullString Then
             MsgBox("Please select a item to delete", MsgBoxStyle.Information, "Delete log")
         Else
-            If MsgBox("Are you sure you want to delete log " + nx + " ?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Delete log") = MsgBoxResult.Yes Then
+            If MsgBox("Are you sure you want to delete log " + itemName + " ?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Delete log") = MsgBoxResult.Yes Then
 
                 ' Only the list row goes; its file disappears when Save rewrites the folder.
                 ListB.Items.RemoveAt(idx)

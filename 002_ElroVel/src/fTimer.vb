@@ -115,15 +115,15 @@ Public Class fTimer
             ' to 59 and borrows from the next field, e.g. 01:00:00 becomes 00:59:59.
             If nmSS.Value <> 0 Then nmSS.Value = nmSS.Value - 1 Else nmSS.Value = 59 : If nmMM.Value <> 0 Then nmMM.Value = nmMM.Value - 1 Else nmMM.Value = 59 : If nmHH.Value <> 0 Then nmHH.Value = nmHH.Value - 1
         End If
-        Dim TimerDisplay As String = CStr(nmHH.Value)
+        Dim TimerDisHH As String = CStr(nmHH.Value)
         ' Pads each field to two digits.
-        If nmHH.Value < 10 Then TimerDisplay = "0" + CStr(nmHH.Value)
+        If nmHH.Value < 10 Then TimerDisHH = "0" + CStr(nmHH.Value)
         Dim TimerDisMM As String = CStr(nmMM.Value)
         If nmMM.Value < 10 Then TimerDisMM = "0" + CStr(nmMM.Value)
         Dim TimerDisSS As String = CStr(nmSS.Value)
         If nmSS.Value < 10 Then TimerDisSS = "0" + CStr(nmSS.Value)
 
-        lTime.Text = TimerDisplay + ":" + TimerDisMM + ":" + TimerDisSS
+        lTime.Text = TimerDisHH + ":" + TimerDisMM + ":" + TimerDisSS
     End Sub
 
     Private Sub bStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bStart.Click
